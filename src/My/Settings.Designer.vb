@@ -42,6 +42,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Host=localhost;Port=5432;Database=fennoren;Username=fennoren;Password=fennoren")>  _
+        Public ReadOnly Property FennorenConnectionString() As String
+            Get
+                Return CType(Me("FennorenConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

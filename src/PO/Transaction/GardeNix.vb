@@ -185,45 +185,45 @@ Public Class GardeNix
                 Throw New ApplicationException(Responsetext & "-ssp_GetStoreDetails4PrintOut")
             End If
             XStoreDetail = XStoreDetails.SelectSingleNode("//StoreDetails/Store")
-            PrintDetail.CellStoreBrandName.Text = XStoreDetail.Attributes.Item("StoreBrandName").Value
-            PrintDetail.lblsName.Text = XStoreDetail.Attributes.Item("StoreBrandName").Value
+            PrintDetail.CellStoreBrandName.Text = XStoreDetail.Attributes.ItemOf("StoreBrandName").Value
+            PrintDetail.lblsName.Text = XStoreDetail.Attributes.ItemOf("StoreBrandName").Value
             ' Address1 is printed only when Address2 is also filled. If Address1 is filled but
             ' Address2 is empty, CellAddress1 keeps the text it had in the layout.
-            If XStoreDetail.Attributes.Item("Address1").Value <> "" Then
-                If XStoreDetail.Attributes.Item("Address2").Value <> "" Then
-                    PrintDetail.CellAddress1.Text = XStoreDetail.Attributes.Item("Address1").Value
+            If XStoreDetail.Attributes.ItemOf("Address1").Value <> "" Then
+                If XStoreDetail.Attributes.ItemOf("Address2").Value <> "" Then
+                    PrintDetail.CellAddress1.Text = XStoreDetail.Attributes.ItemOf("Address1").Value
                 End If
             Else
                 PrintDetail.CellAddress1.Text = ""
             End If
-            If XStoreDetail.Attributes.Item("Address2").Value <> "" Then
-                PrintDetail.CellAddress2.Text = XStoreDetail.Attributes.Item("Address2").Value & ", " & XStoreDetail.Attributes.Item("Address3").Value
+            If XStoreDetail.Attributes.ItemOf("Address2").Value <> "" Then
+                PrintDetail.CellAddress2.Text = XStoreDetail.Attributes.ItemOf("Address2").Value & ", " & XStoreDetail.Attributes.ItemOf("Address3").Value
             Else
                 PrintDetail.CellAddress2.Text = ""
             End If
             ' City is a numeric code, and 0 means no city, so CityName and Pincode are left out.
             ' CDbl throws when the attribute is empty or not numeric.
-            If CDbl(XStoreDetail.Attributes.Item("City").Value) <> 0 Then
-                PrintDetail.CellAddress3.Text = XStoreDetail.Attributes.Item("CityName").Value
-                If (XStoreDetail.Attributes.Item("Pincode").Value <> "") Then
-                    PrintDetail.CellAddress3.Text = PrintDetail.CellAddress3.Text & "  " & XStoreDetail.Attributes.Item("Pincode").Value
+            If CDbl(XStoreDetail.Attributes.ItemOf("City").Value) <> 0 Then
+                PrintDetail.CellAddress3.Text = XStoreDetail.Attributes.ItemOf("CityName").Value
+                If (XStoreDetail.Attributes.ItemOf("Pincode").Value <> "") Then
+                    PrintDetail.CellAddress3.Text = PrintDetail.CellAddress3.Text & "  " & XStoreDetail.Attributes.ItemOf("Pincode").Value
                 End If
             End If
-            If XStoreDetail.Attributes.Item("LandLine").Value <> "" Then
-                PrintDetail.lblPhoneNo.Text = "Phone No  " & XStoreDetail.Attributes.Item("LandLine").Value
+            If XStoreDetail.Attributes.ItemOf("LandLine").Value <> "" Then
+                PrintDetail.lblPhoneNo.Text = "Phone No  " & XStoreDetail.Attributes.ItemOf("LandLine").Value
             End If
-            If XStoreDetail.Attributes.Item("TINNumber").Value <> "" Then
-                PrintDetail.lblTinNumber.Text = "TIN NO     " & XStoreDetail.Attributes.Item("TINNumber").Value
+            If XStoreDetail.Attributes.ItemOf("TINNumber").Value <> "" Then
+                PrintDetail.lblTinNumber.Text = "TIN NO     " & XStoreDetail.Attributes.ItemOf("TINNumber").Value
             Else
                 PrintDetail.lblTinNumber.Text = ""
             End If
-            If XStoreDetail.Attributes.Item("CSTNumber").Value <> "" Then
-                PrintDetail.lblCstNo.Text = "CST NO  " & XStoreDetail.Attributes.Item("CSTNumber").Value
+            If XStoreDetail.Attributes.ItemOf("CSTNumber").Value <> "" Then
+                PrintDetail.lblCstNo.Text = "CST NO  " & XStoreDetail.Attributes.ItemOf("CSTNumber").Value
             Else
                 PrintDetail.lblCstNo.Text = ""
             End If
-            If XStoreDetail.Attributes.Item("DLNumber").Value <> "" Then
-                PrintDetail.lblDLNUmber.Text = "DL No     " & XStoreDetail.Attributes.Item("DLNumber").Value
+            If XStoreDetail.Attributes.ItemOf("DLNumber").Value <> "" Then
+                PrintDetail.lblDLNUmber.Text = "DL No     " & XStoreDetail.Attributes.ItemOf("DLNumber").Value
             Else
                 PrintDetail.lblDLNUmber.Text = ""
             End If
@@ -243,44 +243,44 @@ Public Class GardeNix
                 Throw New ApplicationException(ResponsetextSupp & "-ssp_GetSupplierDetails4PrintOut")
             End If
             XSupplierDetail = XSupplierDetails.SelectSingleNode("//SupplierDetails/Supplier")
-            PrintDetail.cellSupName.Text = " " & XSupplierDetail.Attributes.Item("SupplierName").Value
-            If XSupplierDetail.Attributes.Item("SPAddress1").Value <> String.Empty Then
-                PrintDetail.cellSupAddress1.Text = " " & XSupplierDetail.Attributes.Item("SPAddress1").Value
+            PrintDetail.cellSupName.Text = " " & XSupplierDetail.Attributes.ItemOf("SupplierName").Value
+            If XSupplierDetail.Attributes.ItemOf("SPAddress1").Value <> String.Empty Then
+                PrintDetail.cellSupAddress1.Text = " " & XSupplierDetail.Attributes.ItemOf("SPAddress1").Value
             End If
-            If XSupplierDetail.Attributes.Item("SPAddress2").Value <> String.Empty Then
-                PrintDetail.cellAddress.Text = " " & XSupplierDetail.Attributes.Item("SPAddress2").Value
+            If XSupplierDetail.Attributes.ItemOf("SPAddress2").Value <> String.Empty Then
+                PrintDetail.cellAddress.Text = " " & XSupplierDetail.Attributes.ItemOf("SPAddress2").Value
             End If
-            If XSupplierDetail.Attributes.Item("SPAddress3").Value <> String.Empty Then
-                PrintDetail.cellSupAddress3.Text = " " & XSupplierDetail.Attributes.Item("SPAddress3").Value
+            If XSupplierDetail.Attributes.ItemOf("SPAddress3").Value <> String.Empty Then
+                PrintDetail.cellSupAddress3.Text = " " & XSupplierDetail.Attributes.ItemOf("SPAddress3").Value
             End If
             ' The same numeric city check as for the store applies here. The line reads as
             ' "CityName-PinCode" even when the pin code is empty.
-            If CDbl(XSupplierDetail.Attributes.Item("SPCity").Value) <> 0 Then
-                PrintDetail.cellsupcode.Text = XSupplierDetail.Attributes.Item("SPCityName").Value & "-" & XSupplierDetail.Attributes.Item("SPPinCode").Value
+            If CDbl(XSupplierDetail.Attributes.ItemOf("SPCity").Value) <> 0 Then
+                PrintDetail.cellsupcode.Text = XSupplierDetail.Attributes.ItemOf("SPCityName").Value & "-" & XSupplierDetail.Attributes.ItemOf("SPPinCode").Value
             End If
 
-            PrintDetail.Cellsup.Text = "  Supplier Code  " & XSupplierDetail.Attributes.Item("SupplierCode").Value
-            If XSupplierDetail.Attributes.Item("TDCSTNumber").Value <> "" Then
-                PrintDetail.cellCSTNumber.Text = " CST No    " & XSupplierDetail.Attributes.Item("TDCSTNumber").Value
+            PrintDetail.Cellsup.Text = "  Supplier Code  " & XSupplierDetail.Attributes.ItemOf("SupplierCode").Value
+            If XSupplierDetail.Attributes.ItemOf("TDCSTNumber").Value <> "" Then
+                PrintDetail.cellCSTNumber.Text = " CST No    " & XSupplierDetail.Attributes.ItemOf("TDCSTNumber").Value
             Else
                 PrintDetail.cellCSTNumber.Text = ""
             End If
-            If XSupplierDetail.Attributes.Item("TDTINNumber").Value <> "" Then
-                PrintDetail.cellTINNumber.Text = " TIN No       " & XSupplierDetail.Attributes.Item("TDTINNumber").Value
+            If XSupplierDetail.Attributes.ItemOf("TDTINNumber").Value <> "" Then
+                PrintDetail.cellTINNumber.Text = " TIN No       " & XSupplierDetail.Attributes.ItemOf("TDTINNumber").Value
             Else
                 PrintDetail.cellTINNumber.Text = ""
             End If
-            If XSupplierDetail.Attributes.Item("TDDLNumber").Value <> "" Then
-                PrintDetail.cellDLNumber.Text = " DL.No      " & XSupplierDetail.Attributes.Item("TDDLNumber").Value
+            If XSupplierDetail.Attributes.ItemOf("TDDLNumber").Value <> "" Then
+                PrintDetail.cellDLNumber.Text = " DL.No      " & XSupplierDetail.Attributes.ItemOf("TDDLNumber").Value
             Else
                 PrintDetail.cellDLNumber.Text = ""
             End If
             ' The landline is preferred. The mobile number is printed only when there is no
             ' landline.
-            If XSupplierDetail.Attributes.Item("SPLandLine").Value <> "" Then
-                PrintDetail.CellPNo.Text = " Phone No   " & XSupplierDetail.Attributes.Item("SPLandLine").Value
-            ElseIf XSupplierDetail.Attributes.Item("SPMobile").Value <> "" Then
-                PrintDetail.CellPNo.Text = " Phone No   " & XSupplierDetail.Attributes.Item("SPMobile").Value
+            If XSupplierDetail.Attributes.ItemOf("SPLandLine").Value <> "" Then
+                PrintDetail.CellPNo.Text = " Phone No   " & XSupplierDetail.Attributes.ItemOf("SPLandLine").Value
+            ElseIf XSupplierDetail.Attributes.ItemOf("SPMobile").Value <> "" Then
+                PrintDetail.CellPNo.Text = " Phone No   " & XSupplierDetail.Attributes.ItemOf("SPMobile").Value
             Else
                 PrintDetail.CellPNo.Text = ""
             End If
@@ -298,7 +298,7 @@ Public Class GardeNix
             sDateResp = dateArray(2) & "-" & dateArray(1) & "-" & dateArray(0)
             ' This prints as "StoreAbbrevation/number  / dd-MM-yyyy", with the spacing kept as
             ' written.
-            PrintDetail.CellPONo.Text = XStoreDetail.Attributes.Item("StoreAbbrevation").Value & "/" & CStr(Print_TransactionNumber) & "  / " & sDateResp
+            PrintDetail.CellPONo.Text = XStoreDetail.Attributes.ItemOf("StoreAbbrevation").Value & "/" & CStr(Print_TransactionNumber) & "  / " & sDateResp
 
             Dim pdesc As String
             Dim myNewFreeDisColumn As DataColumn
