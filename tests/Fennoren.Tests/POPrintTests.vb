@@ -82,6 +82,33 @@ Public Class POPrintTests
         Assert.Equal("Purchase Order Cancelled", Print(91, 9).CellTitle.Text)
     End Sub
 
+    <Fact>
+    Public Sub AStoreWithOneAddressLineAndNoCityAndASupplierWithOneLinePrintNoLayoutText()
+        Dim Report As RPO = Print(92, 8)
+
+        Assert.Equal("5 Bazaar Street", Report.CellAddress1.Text)
+        Assert.Equal("", Report.CellAddress3.Text)
+        Assert.Equal("", Report.cellAddress.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CreatePrintReleasesItsConnection()
+        Print(91, 7)
+        Dim Connections As Long = OpenConnections()
+        Print(91, 7)
+        Print(91, 7)
+        Assert.Equal(Connections, OpenConnections())
+    End Sub
+
+    Private Shared Function OpenConnections() As Long
+        Using Con As DbConnection = Helper.GetConnection()
+            Con.Open()
+            Dim Cmd As DbCommand = Con.CreateCommand
+            Cmd.CommandText = "SELECT count(*) FROM pg_stat_activity WHERE datname = current_database()"
+            Return CLng(Cmd.ExecuteScalar)
+        End Using
+    End Function
+
     <Theory>
     <InlineData(93, 10, "No store has the code 93-ssp_GetStoreDetails4PrintOut")>
     <InlineData(91, 11, "No supplier has the code 992-ssp_GetSupplierDetails4PrintOut")>

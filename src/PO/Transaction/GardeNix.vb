@@ -187,12 +187,8 @@ Public Class GardeNix
             XStoreDetail = XStoreDetails.SelectSingleNode("//StoreDetails/Store")
             PrintDetail.CellStoreBrandName.Text = XStoreDetail.Attributes.ItemOf("StoreBrandName").Value
             PrintDetail.lblsName.Text = XStoreDetail.Attributes.ItemOf("StoreBrandName").Value
-            ' Address1 is printed only when Address2 is also filled. If Address1 is filled but
-            ' Address2 is empty, CellAddress1 keeps the text it had in the layout.
             If XStoreDetail.Attributes.ItemOf("Address1").Value <> "" Then
-                If XStoreDetail.Attributes.ItemOf("Address2").Value <> "" Then
-                    PrintDetail.CellAddress1.Text = XStoreDetail.Attributes.ItemOf("Address1").Value
-                End If
+                PrintDetail.CellAddress1.Text = XStoreDetail.Attributes.ItemOf("Address1").Value
             Else
                 PrintDetail.CellAddress1.Text = ""
             End If
@@ -208,6 +204,8 @@ Public Class GardeNix
                 If (XStoreDetail.Attributes.ItemOf("Pincode").Value <> "") Then
                     PrintDetail.CellAddress3.Text = PrintDetail.CellAddress3.Text & "  " & XStoreDetail.Attributes.ItemOf("Pincode").Value
                 End If
+            Else
+                PrintDetail.CellAddress3.Text = ""
             End If
             If XStoreDetail.Attributes.ItemOf("LandLine").Value <> "" Then
                 PrintDetail.lblPhoneNo.Text = "Phone No  " & XStoreDetail.Attributes.ItemOf("LandLine").Value
@@ -249,6 +247,8 @@ Public Class GardeNix
             End If
             If XSupplierDetail.Attributes.ItemOf("SPAddress2").Value <> String.Empty Then
                 PrintDetail.cellAddress.Text = " " & XSupplierDetail.Attributes.ItemOf("SPAddress2").Value
+            Else
+                PrintDetail.cellAddress.Text = ""
             End If
             If XSupplierDetail.Attributes.ItemOf("SPAddress3").Value <> String.Empty Then
                 PrintDetail.cellSupAddress3.Text = " " & XSupplierDetail.Attributes.ItemOf("SPAddress3").Value
@@ -380,6 +380,8 @@ Public Class GardeNix
             Return PrintDetail
         Catch ex As Exception
             Throw ex
+        Finally
+            If Con IsNot Nothing Then Con.Close()
         End Try
     End Function
 
