@@ -125,22 +125,16 @@ Public Class GardeNix
     ''' caller, and no partial report is returned.
     ''' </summary>
     Public Function CreatePrint() As Object Implements IPOPrint.CreatePrint
-        Dim Qty As String = ""
-        Dim Amt As String = ""
-        Dim a As Double = 0
         Try
             Dim ClientName As String = String.Empty
             Dim PrintDetail As RPO = New RPO
             Dim ParamTable As Hashtable = New Hashtable
-            Dim pono As Integer = Print_TransactionNumber
-            Dim sc As Integer = Print_StoreCode
             ' Date1 is built as yyyy-MM-dd only so that it can be split on "-" and reversed below.
             ' The PO number then shows the date as dd-MM-yyyy.
             Dim Date1 As String = Format(Print_TransactionDate, "yyyy-MM-dd")
-            Dim podate As Date = Print_TransactionDate
-            ParamTable.Add("PODate", podate)
-            ParamTable.Add("PONumber", pono)
-            ParamTable.Add("SCode", sc)
+            ParamTable.Add("PODate", Print_TransactionDate)
+            ParamTable.Add("PONumber", Print_TransactionNumber)
+            ParamTable.Add("SCode", Print_StoreCode)
             ParamTable.Add("Status", IsPending)
             ParamTable.Add("POSeries", Print_TransactionSeries)
             Dim POHeader As String
@@ -298,9 +292,9 @@ Public Class GardeNix
             sDateResp = dateArray(2) & "-" & dateArray(1) & "-" & dateArray(0)
             ' This prints as "StoreAbbrevation/number  / dd-MM-yyyy", with the spacing kept as
             ' written.
-            PrintDetail.CellPONo.Text = XStoreDetail.Attributes.ItemOf("StoreAbbrevation").Value & "/" & CStr(Print_TransactionNumber) & "  / " & sDateResp
+            PrintDetail.CellPONo.Text = XStoreDetail.Attributes.ItemOf("StoreAbbrevation").Value & "/" & Print_TransactionNumber & "  / " & sDateResp
 
-            Dim pdesc As String
+            Dim FreeDisExpression As String
             Dim myNewFreeDisColumn As DataColumn
             Dim myNewFreeQtyColumn As DataColumn
             Dim myNewDiscount As DataColumn
@@ -315,8 +309,8 @@ Public Class GardeNix
             ' FreeDis puts free quantity and discount in one printed column: both above 0 gives
             ' FreeQty1/DiscountPer1, otherwise whichever is above 0, else 0. For example, free 2
             ' with discount 4 prints 0.5, free 2 alone prints 2, and discount 4 alone prints 4.
-            pdesc = "IIF(FreeQty1 > 0 AND DiscountPer1 > 0, FreeQty1/DiscountPer1, IIF(FreeQty1 > 0, FreeQty1, IIF(DiscountPer1 > 0, DiscountPer1, 0)))"
-            myNewFreeDisColumn = New DataColumn("FreeDis", System.Type.GetType("System.Double"), pdesc)
+            FreeDisExpression = "IIF(FreeQty1 > 0 AND DiscountPer1 > 0, FreeQty1/DiscountPer1, IIF(FreeQty1 > 0, FreeQty1, IIF(DiscountPer1 > 0, DiscountPer1, 0)))"
+            myNewFreeDisColumn = New DataColumn("FreeDis", System.Type.GetType("System.Double"), FreeDisExpression)
             ds.Tables(0).Columns.Add(myNewFreeDisColumn)
 
 
@@ -375,8 +369,8 @@ Public Class GardeNix
             PrintDetail.lblCheckedBy.Text = CStr(dsHeader.Tables(0).Rows(0).Item("ApprovedBY"))
             ' The words are built from the raw TotalAmount text, not from the two-decimal text
             ' printed above.
-            Dim amtinwords As String = dsHeader.Tables(0).Rows(0).Item("TotalAmount").ToString
-            PrintDetail.lblAmtInWords.Text = "Amount In Words: " & Helper.AmountInWords(amtinwords)
+            Dim TotalAmountText As String = dsHeader.Tables(0).Rows(0).Item("TotalAmount").ToString
+            PrintDetail.lblAmtInWords.Text = "Amount In Words: " & Helper.AmountInWords(TotalAmountText)
             Return PrintDetail
         Catch ex As Exception
             Throw ex
